@@ -22,6 +22,19 @@ Public Class CustomButton
         Zaehler2 = 0
     End Sub
 
+    ''' <summary>
+    ''' Text is drawn without alpha, as GDI does on Windows, so the designers' Transparent fore colour
+    ''' shows as white on the button image under Mono too.
+    ''' </summary>
+    Public Overrides Property ForeColor As Color
+        Get
+            Return MyBase.ForeColor
+        End Get
+        Set(value As Color)
+            MyBase.ForeColor = Color.FromArgb(255, value)
+        End Set
+    End Property
+
     Private Sub TheCrazyProgrammersBtn_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         Schriftgroesse = CInt(Me.Font.Size)
         Me.BackgroundImage = My.Resources.button

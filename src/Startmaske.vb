@@ -1,5 +1,5 @@
 Public Class Startmaske
-    Public Shared rm As New System.Resources.ResourceManager(GetType(String_translation))
+    Public Shared rm As System.Resources.ResourceManager = String_translation.ResourceManager
     Public Shared folder_desktop, Path1, Path2, SQL_NEU, wittmdb_date, Benutzersprache As String
     Public Shared Branche_metall, branche_lebensmittel As String
     Public schriftgroesse As Integer

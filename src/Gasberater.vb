@@ -1,0 +1,15 @@
+''' <summary>
+''' Gas advisor. Startmaske shows or hides the industry buttons from the stored industries.
+''' </summary>
+Public Class Gasberater
+    ' Written by Gaslexikon.
+    Public strtext As String
+
+    Private Sub Gasberater_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        start_festlegen(Me)
+    End Sub
+
+    Private Sub CustomButton1_Click(sender As Object, e As EventArgs) Handles CustomButton1.Click, Me.FormClosed
+        zurueck_zur_Startmaske(Me)
+    End Sub
+End Class
