@@ -1,0 +1,85 @@
+Public Class StartmaskeTests
+    <Fact>
+    Public Sub Branchen_aus_den_Einstellungen_bestimmen_die_Knöpfe_des_Gasberaters()
+        ' The first start switches both industries on.
+        Starten("DE",
+            Sub()
+                Forms.Startmaske.Show()
+                Klicken(Forms.Startmaske.CustomButton2)
+                Assert.True(Forms.Gasberater.Metall_Button.Visible)
+                Assert.True(Forms.Gasberater.Food_Button.Visible)
+                Klicken(Forms.Gasberater.CustomButton1)
+                Klicken(Forms.Startmaske.PictureBox5)
+                Klicken(Forms.Parameter.Lebensmittel_CheckBox)
+                Assert.Equal("False", Wert("Branche", "Food"))
+                Assert.Equal("True", Wert("Branche", "Metal"))
+            End Sub)
+        ' The next start shows Metall only.
+        ImThread(
+            Sub()
+                Forms.Startmaske.Show()
+                Klicken(Forms.Startmaske.CustomButton2)
+                Assert.True(Forms.Gasberater.Metall_Button.Visible)
+                Assert.False(Forms.Gasberater.Food_Button.Visible)
+                Assert.False(Forms.Parameter.Lebensmittel_CheckBox.Checked)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Sprache_aus_den_Einstellungen_gilt_nach_dem_Neustart()
+        Starten("DE",
+            Sub()
+                Forms.Startmaske.Show()
+                Assert.Equal("Gaslexikon", Forms.Startmaske.CustomButton1.Text)
+                Klicken(Forms.Startmaske.PictureBox5)
+                Dim einstellungen = Forms.Parameter
+                Assert.True(einstellungen.deutsch_CheckBox.Checked)
+                Klicken(einstellungen.englisch_CheckBox)
+                Assert.Equal("GB", Wert("Sprache", "Culture"))
+                Assert.True(einstellungen.englisch_CheckBox.Checked)
+                Assert.False(einstellungen.deutsch_CheckBox.Checked)
+                Klicken(einstellungen.französisch_CheckBox)
+                Assert.Equal("FR", Wert("Sprache", "Culture"))
+                Assert.False(einstellungen.englisch_CheckBox.Checked)
+                Klicken(einstellungen.englisch_CheckBox)
+                Assert.Equal({"Das Programm wird jetzt beendet. Starten Sie es neu, damit die Einstellungen wirksam werden."},
+                             Meldungen(Sub() Klicken(einstellungen.CustomButton1)))
+            End Sub)
+        ImThread(
+            Sub()
+                Forms.Startmaske.Show()
+                Assert.Equal("Gas encyclopedia", Forms.Startmaske.CustomButton1.Text)
+                Assert.Equal("The field was empty and has been set to 1.", IGASESforWindows.Startmaske.rm.GetString("feld_leer"))
+                Assert.Equal("Pressure", IGASESforWindows.Startmaske.rm.GetString("Druck"))
+                Assert.True(Forms.Parameter.englisch_CheckBox.Checked)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Jeder_Bildschirm_öffnet_wo_der_letzte_verlassen_wurde()
+        Starten("DE",
+            Sub()
+                Dim start = Forms.Startmaske
+                start.Show()
+                Assert.Equal(New Point(150, 150), start.Location)
+                Dim ort As New Point(150, 150)
+                For Each knopf In {start.CustomButton1, start.CustomButton2, start.CustomButton3, start.CustomButton4, start.CustomButton5, start.CustomButton6}
+                    For Each zurück In {True, False}
+                        Klicken(knopf)
+                        Dim fenster = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Visible And f IsNot start)
+                        Assert.Equal(ort, fenster.Location)
+                        ort = New Point(ort.X + 7, ort.Y + 3)
+                        fenster.Location = ort
+                        If zurück Then
+                            Klicken(fenster.Controls("CustomButton1"))
+                        Else
+                            fenster.Close()
+                        End If
+                        Assert.True(start.Visible)
+                        Auslösen(start, "Activated")
+                        Assert.Equal(ort, start.Location)
+                    Next
+                Next
+            End Sub)
+    End Sub
+End Class
