@@ -56,6 +56,7 @@ Public Class Startmaske
                 Case "FR"
                     My.Application.ChangeUICulture("fr")
                     My.Application.ChangeCulture("de-de")
+                    Parameter.französisch_CheckBox.Checked = True
 
 
                 Case Else

@@ -27,32 +27,31 @@ Public Class StartmaskeTests
 
     <Fact>
     Public Sub Sprache_aus_den_Einstellungen_gilt_nach_dem_Neustart()
-        Starten("DE",
-            Sub()
-                Forms.Startmaske.Show()
-                Assert.Equal("Gaslexikon", Forms.Startmaske.CustomButton1.Text)
-                Klicken(Forms.Startmaske.PictureBox5)
-                Dim einstellungen = Forms.Parameter
-                Assert.True(einstellungen.deutsch_CheckBox.Checked)
-                Klicken(einstellungen.englisch_CheckBox)
-                Assert.Equal("GB", Wert("Sprache", "Culture"))
-                Assert.True(einstellungen.englisch_CheckBox.Checked)
-                Assert.False(einstellungen.deutsch_CheckBox.Checked)
-                Klicken(einstellungen.französisch_CheckBox)
-                Assert.Equal("FR", Wert("Sprache", "Culture"))
-                Assert.False(einstellungen.englisch_CheckBox.Checked)
-                Klicken(einstellungen.englisch_CheckBox)
-                Assert.Equal({"Das Programm wird jetzt beendet. Starten Sie es neu, damit die Einstellungen wirksam werden."},
-                             Meldungen(Sub() Klicken(einstellungen.CustomButton1)))
-            End Sub)
-        ImThread(
-            Sub()
-                Forms.Startmaske.Show()
-                Assert.Equal("Gas encyclopedia", Forms.Startmaske.CustomButton1.Text)
-                Assert.Equal("The field was empty and has been set to 1.", IGASESforWindows.Startmaske.rm.GetString("feld_leer"))
-                Assert.Equal("Pressure", IGASESforWindows.Startmaske.rm.GetString("Druck"))
-                Assert.True(Forms.Parameter.englisch_CheckBox.Checked)
-            End Sub)
+        For Each fall In {({"englisch_CheckBox", "GB", "Gas encyclopedia", "The field was empty and has been set to 1.", "Pressure"}),
+                          ({"französisch_CheckBox", "FR", "Lexique des gaz", "Le champ était vide et a été mis à 1.", "Pression"})}
+            Starten("DE",
+                Sub()
+                    Forms.Startmaske.Show()
+                    Assert.Equal("Gaslexikon", Forms.Startmaske.CustomButton1.Text)
+                    Klicken(Forms.Startmaske.PictureBox5)
+                    Dim einstellungen = Forms.Parameter
+                    Dim sprachen = {einstellungen.deutsch_CheckBox, einstellungen.englisch_CheckBox, einstellungen.französisch_CheckBox}
+                    Assert.Equal({"deutsch_CheckBox"}, sprachen.Where(Function(c) c.Checked).Select(Function(c) c.Name))
+                    Klicken(einstellungen.Controls(fall(0)))
+                    Assert.Equal(fall(1), Wert("Sprache", "Culture"))
+                    Assert.Equal({fall(0)}, sprachen.Where(Function(c) c.Checked).Select(Function(c) c.Name))
+                    Assert.Equal({"Das Programm wird jetzt beendet. Starten Sie es neu, damit die Einstellungen wirksam werden."},
+                                 Meldungen(Sub() Klicken(einstellungen.CustomButton1)))
+                End Sub)
+            ImThread(
+                Sub()
+                    Forms.Startmaske.Show()
+                    Assert.Equal(fall(2), Forms.Startmaske.CustomButton1.Text)
+                    Assert.Equal(fall(3), IGASESforWindows.Startmaske.rm.GetString("feld_leer"))
+                    Assert.Equal(fall(4), IGASESforWindows.Startmaske.rm.GetString("Druck"))
+                    Assert.True(CType(Forms.Parameter.Controls(fall(0)), CheckBox).Checked)
+                End Sub)
+        Next
     End Sub
 
     <Fact>
