@@ -289,6 +289,7 @@ Public Class Durchflussrechner
     Private Sub start_festlegen() 'Der wert für die Startposition aus der Registry wird gelesen, in x und y Wert zerlegt
         Dim werte As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
         Dim test3 As String = werte
+        If test3 = "" Then test3 = "(x=150,y=150)"
         Dim Posa1, Posa2, Posb1, Posb2 As Integer
         ' The value is stored as Point.ToString, e.g. "{X=100,Y=50}". Text compare finds the
         ' capital letters. Here X gives Posa1 = 4 and the comma is at 7, so Mid(4,3) = "100".

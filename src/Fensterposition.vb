@@ -9,6 +9,7 @@ Module Fensterposition
 
     Public Sub start_festlegen(ByVal fenster As Form)
         Dim wert As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
+        If wert = "" Then wert = "(x=150,y=150)"
         Dim x As Integer = InStr(1, wert, "x", CompareMethod.Text) + 2
         Dim y As Integer = InStr(1, wert, "y", CompareMethod.Text) + 2
         fenster.Location = New Point(Mid(wert, x, InStr(wert, ",") - x), Mid(wert, y, Len(wert) - y))

@@ -24,6 +24,7 @@ Public Class FragenSieLorlavio
     Private Sub start_festlegen()
         Dim x As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
         Dim p As String = x
+        If p = "" Then p = "(x=150,y=150)"
         Dim start, ende As Integer
         Dim x1 As Integer = (InStr(1, p, "x", Microsoft.VisualBasic.CompareMethod.Text)) + 2
         Dim x2 As Integer = InStr(1, p, ",", Microsoft.VisualBasic.CompareMethod.Text)

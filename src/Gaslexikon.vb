@@ -22,6 +22,7 @@ Public Class Gaslexikon
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\igases\Sprache",
           "Culture", Nothing) Is Nothing Then
             sprache = ""
+            Sprache_nr = 1
         Else
             sprache = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\igases\Sprache", "Culture", Nothing)
             ' sprache becomes the tag suffix used for Description and Safety_Note. Sprache_nr is
@@ -303,10 +304,10 @@ Public Class Gaslexikon
         wert = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
 
         Dim strtemp As String = CStr(wert)
+        If strtemp = "" Then strtemp = "(x=150,y=150)"
 
         ' Expects the text that Posmerken stores, such as "{X=120,Y=45}". "x" is found at 2, so
-        ' the number starts at 4 and runs up to the comma at 7, giving "120". There is no fallback
-        ' if the value is absent or in another format.
+        ' the number starts at 4 and runs up to the comma at 7, giving "120".
         Dim Start As Integer = InStr(1, strtemp, "x", CompareMethod.Text) + 2
         Dim ende As Integer = InStr(1, strtemp, ",", CompareMethod.Text)
 

@@ -47,9 +47,10 @@ Public Class Parameter
     End Sub
 
     Private Sub start_festlegen()
-        ' Expects a value already saved by Posmerken.
+        ' Reads the value saved by Posmerken, or the start menu's default position.
         Dim meinwert As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
         Dim Stringmeinwert As String = meinwert
+        If Stringmeinwert = "" Then Stringmeinwert = "(x=150,y=150)"
         Dim X As Integer
         Dim Y As Integer
 

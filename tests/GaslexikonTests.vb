@@ -48,6 +48,12 @@ Public Class GaslexikonTests
 
     <Fact>
     Public Sub Namen_und_Texte_folgen_der_gespeicherten_Sprache()
+        ' Without a stored language the names are German, as the texts are.
+        Starten("",
+            Sub()
+                Forms.Gaslexikon.Show()
+                Assert.Equal("Acetylen (C2H2)", Forms.Gaslexikon.Gasarten_ListBox.Items(0))
+            End Sub)
         For Each fall In {({"GB", "Carbon dioxide (CO2)", " Carbonic anhydride", "Colourless, non-flammable gas", "Collects near the floor"}),
                           ({"FR", "Dioxyde de carbone (CO2)", " Gaz carbonique", "Gaz incolore et ininflammable", "S'accumule près du sol"})}
             Starten(fall(0),

@@ -81,4 +81,16 @@ Public Class StartmaskeTests
                 Next
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Ohne_gespeicherte_Position_öffnet_jeder_Bildschirm_an_der_Startposition()
+        For Each name In {"Gaslexikon", "Gasberater", "Umrechner", "Durchflussrechner", "LORLAVIODatenblätter", "FragenSieLorlavio", "Parameter"}
+            Starten("DE",
+                Sub()
+                    Dim fenster As Form = Forms.GetType().GetProperty(name).GetValue(Forms)
+                    fenster.Show()
+                    Assert.Equal(New Point(150, 150), fenster.Location)
+                End Sub)
+        Next
+    End Sub
 End Class
