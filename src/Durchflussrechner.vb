@@ -176,6 +176,8 @@ Public Class Durchflussrechner
 
         Dim csubs As Double
         csubs = p1 - p2
+        ' A back pressure above the inlet pressure gives no flow, as equal pressures do.
+        If csubs < 0 Then csubs = 0
         ' Below half the absolute inlet pressure the drop is subcritical and depends on p2; from
         ' there on the flow is choked and uses p1 only. At dp = p1/2 both formulas give the same
         ' value. Example: 4 and 2 bar entered give 5 and 3, and dp = 2 < 2.5.
@@ -308,7 +310,7 @@ Public Class Durchflussrechner
         ' below.
         Dim w As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\igases\Startposition", "Start", Nothing)
         If w Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Startposition")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Startposition").Close()
             ' SetValue stores the Point as its ToString text, which is what start_festlegen
             ' parses.
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Me.Location)

@@ -44,7 +44,7 @@ Public Class FragenSieLorlavio
 
     Private Sub Posmerken()
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\igases\Startposition", "Start", Nothing) Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Startposition")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Startposition").Close()
             ' The Point is written as its text form, which start_festlegen parses back.
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Me.Location)
         Else

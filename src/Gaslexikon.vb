@@ -333,7 +333,7 @@ Public Class Gaslexikon
 
             ' Hier anlegen falls Key nicht da ist
 
-            My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Startposition")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Startposition").Close()
             ' Me.Location is a Point, so it is written as its text form "{X=..,Y=..}", which
             ' start_festlegen parses.
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Me.Location)

@@ -24,7 +24,7 @@ Public Class Startmaske
             ' Only the Food value is checked. On first run both industries are switched on by
             ' writing "True" for Food and Metal.
             If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\igases\Branche", "Food", Nothing) Is Nothing Then
-                My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Branche")
+                My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Branche").Close()
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Branche", "Food", "True")
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Branche", "Metal", "True")
                 Branche_metall = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\igases\Branche", "Metal", Nothing)
@@ -152,10 +152,10 @@ Public Class Startmaske
     Private Sub Startmaske_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Debug.Print("Debug:Auswahlseite_Formclose fertig!")
         Dim prozess As Process
-        ' Closing the start window ends every process with this name, including other running
-        ' instances.
+        ' Closing the start window ends this program's own process, and leaves other running
+        ' instances alone.
         For Each prozess In Process.GetProcessesByName("Igases for Windows")
-            prozess.Kill()
+            If prozess.Id = Process.GetCurrentProcess().Id Then prozess.Kill()
         Next
     End Sub
 
@@ -165,7 +165,7 @@ Public Class Startmaske
     End Sub
     Private Sub Posmerken()
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\igases\Startposition", "Start", Nothing) Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Startposition")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\LORLAVIO\Igases\Startposition").Close()
             ' A Point is stored as its text form, for example "{X=150,Y=150}", which
             ' start_festlegen parses.
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Me.Location)
