@@ -64,13 +64,11 @@ Public Class Durchflussrechner
         Gasmenge_ComboBox.Text = "Nm3/h"
         Temperatur_comboBox.Text = "°C"
 
-        Dim test As String
         Dim i As Integer
         For i = 0 To Gasarten.GetUpperBound(0)
             Try
                 ' If the lookup throws, the table name is used unchanged. Either way there is
                 ' exactly one item per row.
-                test = Startmaske.rm.GetString(Gasarten(i, 0))
                 Gasarten_ComboBox.Items.Add(Startmaske.rm.GetString(Gasarten(i, 0)))
             Catch ex As Exception
                 Gasarten_ComboBox.Items.Add(Gasarten(i, 0))
@@ -161,7 +159,7 @@ Public Class Durchflussrechner
             Durchfluss_TextBox.Text = Q
         End If
     End Sub
-    Private Sub flowberechnung(ByVal kvwert As String, ByVal p1 As Double, ByVal p2 As Double, ByVal dichte As Double, ByVal temperatur As Double)
+    Private Sub flowberechnung(ByVal kvwert As Double, ByVal p1 As Double, ByVal p2 As Double, ByVal dichte As Double, ByVal temperatur As Double)
         ' Umrechnung der Drücke auf bar
         p1 = Wert_umrechnen("Druck", p1, Vordruck_ComboBox.Text, "bar")
         p2 = Wert_umrechnen("Druck", p2, Hinterdruck_ComboBox.Text, "bar")
@@ -289,19 +287,18 @@ Public Class Durchflussrechner
         Process.Start("IExplore.exe", "http://r.vendor.example/r.php?cmp=igases_desktop&eml=info@vendor.example&red=http://www.vendor.example")
     End Sub
     Private Sub start_festlegen() 'Der wert für die Startposition aus der Registry wird gelesen, in x und y Wert zerlegt
-        Dim werte As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
-        Dim test3 As String = werte
-        If test3 = "" Then test3 = "(x=150,y=150)"
+        Dim wert As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
+        If wert = "" Then wert = "(x=150,y=150)"
         Dim Posa1, Posa2, Posb1, Posb2 As Integer
         ' The value is stored as Point.ToString, e.g. "{X=100,Y=50}". Text compare finds the
         ' capital letters. Here X gives Posa1 = 4 and the comma is at 7, so Mid(4,3) = "100".
-        Posa1 = InStr(1, test3, "x", CompareMethod.Text) + 2
-        Posa2 = InStr(1, test3, ",", CompareMethod.Text)
-        Posb1 = InStr(1, test3, "y", CompareMethod.Text) + 2
+        Posa1 = InStr(1, wert, "x", CompareMethod.Text) + 2
+        Posa2 = InStr(1, wert, ",", CompareMethod.Text)
+        Posb1 = InStr(1, wert, "y", CompareMethod.Text) + 2
         ' Using Len as the end drops the closing brace: Mid(10, 12-10) = "50".
-        Posb2 = Len(test3)
-        Dim posX As Integer = Mid(test3, Posa1, Posa2 - Posa1)
-        Dim posY As Integer = Mid(test3, Posb1, Posb2 - Posb1)
+        Posb2 = Len(wert)
+        Dim posX As Integer = Mid(wert, Posa1, Posa2 - Posa1)
+        Dim posY As Integer = Mid(wert, Posb1, Posb2 - Posb1)
         'Hier werden die Startkoordinaten eingesetzt:
         Me.Location = New Point(posX, posY)
     End Sub

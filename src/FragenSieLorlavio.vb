@@ -1,5 +1,5 @@
 Public Class FragenSieLorlavio
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomButton2.Click
+    Private Sub CustomButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomButton2.Click
         Process.Start("mailto:contact@vendor.example?subject=" & Startmaske.rm.GetString("FrageIGASES"))
     End Sub
 
@@ -22,8 +22,7 @@ Public Class FragenSieLorlavio
     End Sub
 
     Private Sub start_festlegen()
-        Dim x As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
-        Dim p As String = x
+        Dim p As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
         If p = "" Then p = "(x=150,y=150)"
         Dim start, ende As Integer
         Dim x1 As Integer = (InStr(1, p, "x", Microsoft.VisualBasic.CompareMethod.Text)) + 2

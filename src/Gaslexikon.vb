@@ -49,7 +49,6 @@ Public Class Gaslexikon
         pfad = pfad + "\gase.xml"
 
         xmldoc.Load(pfad)
-        Dim str1 As String = (xmldoc.DocumentElement.BaseURI) + vbCr
         xmlelem = xmldoc.DocumentElement
 
         Gasarten_ListBox.Items.Clear()
@@ -96,7 +95,6 @@ Public Class Gaslexikon
         yspace = 70
 
         xmldoc.Load(pfad)
-        Dim str1 As String = (xmldoc.DocumentElement.BaseURI) + vbCr
         xmlelem = xmldoc.DocumentElement
 
         ' Description and safety notes stay hidden unless their lookups below succeed, because
@@ -299,25 +297,21 @@ Public Class Gaslexikon
         Dim y As Integer
         Dim x As Integer
 
-        Dim wert As Object
-
-        wert = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
-
-        Dim strtemp As String = CStr(wert)
-        If strtemp = "" Then strtemp = "(x=150,y=150)"
+        Dim wert As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
+        If wert = "" Then wert = "(x=150,y=150)"
 
         ' Expects the text that Posmerken stores, such as "{X=120,Y=45}". "x" is found at 2, so
         ' the number starts at 4 and runs up to the comma at 7, giving "120".
-        Dim Start As Integer = InStr(1, strtemp, "x", CompareMethod.Text) + 2
-        Dim ende As Integer = InStr(1, strtemp, ",", CompareMethod.Text)
+        Dim Start As Integer = InStr(1, wert, "x", CompareMethod.Text) + 2
+        Dim ende As Integer = InStr(1, wert, ",", CompareMethod.Text)
 
-        x = CInt(Mid(strtemp, Start, ende - Start))
+        x = CInt(Mid(wert, Start, ende - Start))
 
-        Start = InStr(1, strtemp, "y", CompareMethod.Text) + 2
-        ende = Len(strtemp)
+        Start = InStr(1, wert, "y", CompareMethod.Text) + 2
+        ende = Len(wert)
         ' The length ende - Start drops the closing brace. For "{X=120,Y=45}" (length 12), "y" is
         ' at 8, so Start is 10 and the length is 2, giving "45".
-        y = CInt(Mid(strtemp, Start, ende - Start))
+        y = CInt(Mid(wert, Start, ende - Start))
 
         Me.Location = New Point(x, y)
 

@@ -11,9 +11,9 @@ Public Class Parameter
         Posmerken()
         Me.Hide()
         MessageBox.Show(Startmaske.rm.GetString("Neustart"))
-        Dim Prozesss() As Process
-        Prozesss = Process.GetProcessesByName("Igases for Windows")
-        For Each neuProzess As Process In Prozesss
+        Dim Prozesse() As Process
+        Prozesse = Process.GetProcessesByName("Igases for Windows")
+        For Each neuProzess As Process In Prozesse
             neuProzess.Kill()
         Next
         Startmaske.Show()
@@ -48,9 +48,8 @@ Public Class Parameter
 
     Private Sub start_festlegen()
         ' Reads the value saved by Posmerken, or the start menu's default position.
-        Dim meinwert As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
-        Dim Stringmeinwert As String = meinwert
-        If Stringmeinwert = "" Then Stringmeinwert = "(x=150,y=150)"
+        Dim meinwert As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
+        If meinwert = "" Then meinwert = "(x=150,y=150)"
         Dim X As Integer
         Dim Y As Integer
 
@@ -58,17 +57,16 @@ Public Class Parameter
         Dim Ende As Integer
         ' Option Compare Text lets "x" match the "X" that Point.ToString writes. For
         ' "{X=100,Y=200}": "x" is at 2, so Beginn is 4, the comma is at 7, and X is "100".
-        Beginn = InStr(1, Stringmeinwert, "x") + 2
-        Ende = InStr(1, Stringmeinwert, ",")
-        X = Mid(Stringmeinwert, Beginn, Ende - Beginn)
+        Beginn = InStr(1, meinwert, "x") + 2
+        Ende = InStr(1, meinwert, ",")
+        X = Mid(meinwert, Beginn, Ende - Beginn)
         ' Y starts after "Y=" (10). Ende is the full length (13), so the length 3 drops the
         ' closing brace and gives "200".
-        Beginn = InStr(1, Stringmeinwert, "y") + 2
-        Ende = Len(Stringmeinwert)
-        Y = Mid(Stringmeinwert, Beginn, Ende - Beginn)
+        Beginn = InStr(1, meinwert, "y") + 2
+        Ende = Len(meinwert)
+        Y = Mid(meinwert, Beginn, Ende - Beginn)
 
-        Dim punkt As New Point(X, Y)
-        Me.Location = punkt
+        Me.Location = New Point(X, Y)
 
     End Sub
     Private Sub Posmerken()

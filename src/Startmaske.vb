@@ -175,11 +175,9 @@ Public Class Startmaske
         End If
     End Sub
     Private Sub start_festlegen()
-        Dim wertlesen As Object
         Dim y, x, position As Integer
         Dim wert As String
-        wertlesen = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
-        wert = wertlesen
+        wert = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\LORLAVIO\Igases\Startposition", "Start", Nothing)
 
         ' With "(x=150,y=150)", "x" is at 2, so X starts at 4; the comma is at 7, giving Mid(4,3)
         ' = "150". Y starts at 10 and Len is 13, giving "150" without the closing bracket. The
