@@ -7,8 +7,8 @@ Imports System.Drawing.Drawing2D
 Public Class CustomButton
     Inherits Button
     Public Schriftgroesse As Integer
-    Public Zaehler1 As Integer
-    Public Zaehler2 As Integer
+    Public Zaehler_MouseEnter As Integer
+    Public Zaehler_MouseLeave As Integer
 
     Sub New()
         Me.FlatStyle = Windows.Forms.FlatStyle.Flat
@@ -18,8 +18,8 @@ Public Class CustomButton
         Me.BackColor = Color.Transparent
         Me.BackgroundImage = My.Resources.Button_inaktiv
         Me.BackgroundImageLayout = ImageLayout.Stretch
-        Zaehler1 = 0
-        Zaehler2 = 0
+        Zaehler_MouseEnter = 0
+        Zaehler_MouseLeave = 0
     End Sub
 
     ''' <summary>
@@ -54,8 +54,7 @@ Public Class CustomButton
         Me.Font = New Font(Font.Name, Schriftgroesse + 1, Font.Style)
 
         Me.BackColor = Color.Transparent
-        ' Counts enters; Zaehler2 counts leaves.
-        Zaehler1 = (Zaehler1 + 1)
+        Zaehler_MouseEnter += 1
     End Sub
 
     Private Sub TheCrazyProgrammersBtn_MouseLeave(sender As Object, e As System.EventArgs) Handles MyBase.MouseLeave
@@ -63,7 +62,7 @@ Public Class CustomButton
         Me.BackgroundImage = My.Resources.button
         Me.Font = New Font(Font.Name, Schriftgroesse - 1, Font.Style)
         Me.BackColor = Color.Transparent
-        Zaehler2 = (Zaehler2 + 1)
+        Zaehler_MouseLeave += 1
     End Sub
 
     ''' <summary>

@@ -15,8 +15,8 @@ Public Class KnopfUndLinkTests
                 Assert.Equal(größe + 1, knopf.Font.Size)
                 Auslösen(knopf, "MouseLeave")
                 Assert.Equal(größe, knopf.Font.Size)
-                Assert.Equal(1, knopf.Zaehler1)
-                Assert.Equal(1, knopf.Zaehler2)
+                Assert.Equal(1, knopf.Zaehler_MouseEnter)
+                Assert.Equal(1, knopf.Zaehler_MouseLeave)
                 ' The designers' Transparent fore colour is drawn opaque, as GDI draws it.
                 Assert.Equal(255, knopf.ForeColor.A)
             End Sub)
